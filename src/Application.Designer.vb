@@ -1,0 +1,16 @@
+Namespace My
+    
+    Partial Friend Class MyApplication
+        
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Public Sub New()
+            MyBase.New()
+            Me.SaveMySettingsOnExit = True
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = New Global.System.Windows.Forms.Form()
+        End Sub
+    End Class
+End Namespace
